@@ -1,0 +1,2 @@
+CREATE SCHEMA Production;
+CREATE TABLE Production.Product (ProductID integer PRIMARY KEY, Name text);
